@@ -1,0 +1,64 @@
+Option Strict Off
+Option Explicit On
+Friend Class FrmAddMsg
+	Inherits System.Windows.Forms.Form
+	
+	Dim TxtColor As Object
+	Dim TxtEffect As Object
+	
+	Private Sub CmdAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdAdd.Click
+		Add_Renamed()
+	End Sub
+	
+	Private Sub CmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdCancel.Click
+		' Cancel leaves TxtColor and TxtEffect unchanged.
+		Me.Close()
+	End Sub
+	
+	Private Sub FrmAddMsg_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+		Dim KeyCode As Short = eventArgs.KeyCode
+		Dim Shift As Short = eventArgs.KeyData \ &H10000
+        ' 13 is Enter. KeyPreview is off, so Enter typed in TxtMsg is handled by TxtMsg_KeyDown.
+        If KeyCode = 13 Then
+            Add_Renamed()
+        End If
+    End Sub
+	
+	Private Sub FrmAddMsg_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		
+		TxtMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(77, 127, 230))
+		
+	End Sub
+	
+	Public Sub Add_Renamed()
+		Dim i As Object
+		' A message of only spaces counts as blank; the dialog then stays open for another try.
+		If Trim(TxtMsg.Text) <> "" Then
+			For i = 0 To OptColor.UBound
+				' Each group box allows one checked button and index 0 starts checked; its Tag is
+				' unset, so "None" leaves the value Nothing.
+				If OptColor(i).Checked = True Then
+					TxtColor = OptColor(i).Tag
+				End If
+			Next 
+			
+			For i = 0 To OptEffect.UBound
+				If OptEffect(i).Checked = True Then
+					TxtEffect = OptEffect(i).Tag
+				End If
+			Next 
+			
+			Close()
+		Else
+			MsgBox("The message box can not be blank!", MsgBoxStyle.Critical)
+		End If
+	End Sub
+	
+	Private Sub TxtMsg_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TxtMsg.KeyDown
+		Dim KeyCode As Short = eventArgs.KeyCode
+		Dim Shift As Short = eventArgs.KeyData \ &H10000
+        If KeyCode = 13 Then
+            Add_Renamed()
+        End If
+    End Sub
+End Class

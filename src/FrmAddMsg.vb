@@ -3,8 +3,8 @@ Option Explicit On
 Friend Class FrmAddMsg
 	Inherits System.Windows.Forms.Form
 	
-	Dim TxtColor As Object
-	Dim TxtEffect As Object
+	Public TxtColor As Object
+	Public TxtEffect As Object
 	
 	Private Sub CmdAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdAdd.Click
 		Add_Renamed()

@@ -1,7 +1,8 @@
 Module MainModule
 	Public Sub Main()
-		Dim Frm As New FrmAddMsg
-		Frm.ShowDialog()
-		Console.WriteLine(Frm.TxtColor & Frm.TxtEffect & Frm.TxtMsg.Text)
+		Using Frm As New FrmAddMsg
+			Frm.ShowDialog()
+			Console.WriteLine(Frm.TxtColor & Frm.TxtEffect & Frm.TxtMsg.Text)
+		End Using
 	End Sub
 End Module

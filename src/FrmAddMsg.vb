@@ -7,7 +7,7 @@ Friend Class FrmAddMsg
 	Public TxtEffect As Object
 	
 	Private Sub CmdAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdAdd.Click
-		Add_Renamed()
+		AddMessage()
 	End Sub
 	
 	Private Sub CmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdCancel.Click
@@ -20,7 +20,7 @@ Friend Class FrmAddMsg
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
         ' 13 is Enter. KeyPreview is off, so Enter typed in TxtMsg is handled by TxtMsg_KeyDown.
         If KeyCode = 13 Then
-            Add_Renamed()
+            AddMessage()
         End If
     End Sub
 	
@@ -30,7 +30,7 @@ Friend Class FrmAddMsg
 		
 	End Sub
 	
-	Public Sub Add_Renamed()
+	Public Sub AddMessage()
 		Dim i As Object
 		' A message of only spaces counts as blank; the dialog then stays open for another try.
 		If Trim(TxtMsg.Text) <> "" Then
@@ -58,7 +58,7 @@ Friend Class FrmAddMsg
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000
         If KeyCode = 13 Then
-            Add_Renamed()
+            AddMessage()
         End If
     End Sub
 End Class

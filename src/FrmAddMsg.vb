@@ -16,10 +16,8 @@ Friend Class FrmAddMsg
 	End Sub
 	
 	Private Sub FrmAddMsg_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-        ' 13 is Enter. KeyPreview is off, so Enter typed in TxtMsg is handled by TxtMsg_KeyDown.
-        If KeyCode = 13 Then
+        ' KeyPreview is off, so Enter typed in TxtMsg is handled by TxtMsg_KeyDown.
+        If eventArgs.KeyCode = System.Windows.Forms.Keys.Return Then
             AddMessage()
         End If
     End Sub
@@ -55,9 +53,7 @@ Friend Class FrmAddMsg
 	End Sub
 	
 	Private Sub TxtMsg_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TxtMsg.KeyDown
-		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 13 Then
+        If eventArgs.KeyCode = System.Windows.Forms.Keys.Return Then
             AddMessage()
         End If
     End Sub

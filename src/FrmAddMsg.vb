@@ -29,7 +29,7 @@ Friend Class FrmAddMsg
 	End Sub
 	
 	Public Sub AddMessage()
-		Dim i As Object
+		Dim i As Short
 		' A message of only spaces counts as blank; the dialog then stays open for another try.
 		If Trim(TxtMsg.Text) <> "" Then
 			For i = 0 To OptColor.UBound
